@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Options dialog. Each colour or font change is pushed straight onto the other forms through their
 ''' VB default instances and then recorded in My.Settings. The language choice goes through the
-''' private settings instance declared at the bottom instead.
+''' settings field declared at the bottom.
 ''' </summary>
 Public Class Form2
 
@@ -236,7 +236,7 @@ Public Class Form2
             RestoreWizard.CopyCtrlCToolStripMenuItem.ForeColor = (Colordig1.color)
             RestoreWizard.PasteCtrlVToolStripMenuItem.ForeColor = (Colordig1.color)
             RestoreWizard.CutCtrlXToolStripMenuItem.ForeColor = (Colordig1.color)
-            ' Stored on My.Settings, which the private settings instance does not save.
+            ' Stored on My.Settings, which is saved when the program exits.
             My.Settings.PFcolor = Colordig1.Color
         End If
     End Sub
@@ -419,7 +419,7 @@ Public Class Form2
     ''' The other forms are restyled only by the button handlers.
     ''' </summary>
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' Lezu comes from the private instance. If it is empty the box shows no text, and Button2
+        ' Lezu comes from the settings field. If it is empty the box shows no text, and Button2
         ' then asks the user to pick a language.
         ComboBox1.Text = settings.Lezu
         ' Update_date is a Boolean, so the two branches cover every case. The stored value always
@@ -504,7 +504,7 @@ Public Class Form2
     ''' The form has no control box, so OK is the normal way to close it.
     ''' </summary>
     Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
-        ' Lezu is written and saved through the private settings instance.
+        ' Lezu is written and saved through the settings field.
         settings.Lezu = ComboBox1.Text
         settings.Save()
         ' Update_date goes to My.Settings after the Save above, so that Save does not write it.
@@ -564,10 +564,9 @@ Public Class Form2
         End If
     End Sub
     ''' <summary>
-    ''' This is a separate MySettings object, not the My.Settings default instance. It loads its
-    ''' values when this form is constructed, and settings.Save() writes only this object, so values
-    ''' assigned to My.Settings are not saved by it.
+    ''' The My.Settings default instance. A separate MySettings object would lose the language at
+    ''' exit, where My.Settings is saved and Mono writes every setting, the unchanged ones too.
     ''' </summary>
-    Private settings As New My.MySettings
+    Private settings As My.MySettings = My.Settings
 
 End Class
