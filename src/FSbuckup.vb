@@ -19,9 +19,7 @@ Public Class FSbuckup
         dialog.Title = "Save File"
         dialog.ShowDialog(Me)
         Try
-            ' File.AppendText adds to an existing file instead of replacing it, so choosing an
-            ' existing .hfb puts this copy after its old content.
-            sw = File.AppendText(dialog.FileName)
+            sw = File.CreateText(dialog.FileName)
             sw.Write(Form1.RichTextBox1.Text)
             sw.Flush()
             sw.Close()
