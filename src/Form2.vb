@@ -477,13 +477,13 @@ Public Class Form2
         If ComboBox1.Text = "English(Defult)" Then
             Dim eng = MsgBox("You are currently using the english version . Do you want to download it anywhay ? Click ok to download it , click cancel to cancel the operation", MsgBoxStyle.OkCancel)
             If eng = vbOK Then
-                MsgBox("Your browser will open SelviZo Downloads page , you can download there Armenian version of this program", MsgBoxStyle.Information)
+                MsgBox("Your browser will open SelviZo Downloads page , you can download there English version of this program", MsgBoxStyle.Information)
                 Process.Start("http://downloads.example/downloads.html")
 
             ElseIf eng = vbCancel Then
             End If
         ElseIf ComboBox1.Text = "Armenian(Հայերեն)" Then
-            MsgBox("Your browser will open SelviZo Downloads page , you can download there English version of this program", MsgBoxStyle.Information)
+            MsgBox("Your browser will open SelviZo Downloads page , you can download there Armenian version of this program", MsgBoxStyle.Information)
             Process.Start("http://am.downloads.example/1350138114081378138114041398140014101396139813811408.html")
         ElseIf ComboBox1.Text = "Dutch(Nederlands)" Then
             MsgBox("Your browser will open SelviZo Downloads page , you can download there Nederlands version of this program", MsgBoxStyle.Information)

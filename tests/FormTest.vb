@@ -37,7 +37,13 @@ Public MustInherit Class FormTest
         Dim options = OpenOptions()
         options.ComboBox1.Text = choice
         Dim shown As New List(Of String)
-        Answering(Sub() options.Button2.PerformClick(),
+        Answering(Sub()
+                      Try
+                          options.Button2.PerformClick()
+                      Catch ex As ComponentModel.Win32Exception
+                          ' Mono 6.8 cannot hand the download page to a browser.
+                      End Try
+                  End Sub,
                   buttons.Select(Function(button) New Action(Of Form)(Sub(box)
                                                                           shown.Add(Message(box))
                                                                           Press(box, button)

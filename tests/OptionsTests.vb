@@ -30,6 +30,17 @@ Public Class OptionsTests
         Run(Sub() Assert.StartsWith("You are currently using the english version", Download("English(Defult)", "Cancel").Single()))
     End Sub
 
+    <Theory>
+    <InlineData("English(Defult)", "English")>
+    <InlineData("Armenian(Հայերեն)", "Armenian")>
+    <InlineData("Dutch(Nederlands)", "Nederlands")>
+    <InlineData("Russian(Русский)", "Russian")>
+    Public Sub DownloadNamesTheChosenLanguage(choice As String, language As String)
+        ' The language in use is asked about first.
+        Dim buttons = If(choice = "English(Defult)", {"OK", "OK"}, {"OK"})
+        Run(Sub() Assert.Contains("download there " & language & " version", Download(choice, buttons).Last()))
+    End Sub
+
     <Fact>
     Public Sub CancelOnDefaultSettingsChangesNothing()
         Run(Sub()
