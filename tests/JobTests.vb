@@ -261,6 +261,7 @@ Public Class JobTests
                 Answering(Sub() Forms.Form1.AboutToolStripMenuItem.PerformClick(),
                           Sub(box)
                               Assert.Same(about, box)
+                              Assert.Equal("About SelviZo Host File Editor", about.Text)
                               Assert.Equal("SelviZo Host File Editor", about.LabelProductName.Text)
                               Assert.Equal("Version 1.0.0.0", about.LabelVersion.Text)
                               Assert.Equal("SelviZo", about.LabelCompanyName.Text)
