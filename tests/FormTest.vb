@@ -29,26 +29,35 @@ Public MustInherit Class FormTest
         Return Forms.Form2
     End Function
 
+    ''' <summary>The file that the stand-in opener in stubs/bin writes the pages it is handed to.</summary>
+    Private ReadOnly Pages As String = IO.Path.GetTempFileName()
+
     ''' <summary>
     ''' Chooses a language in Options and clicks Download, answering the messages it shows with the
-    ''' buttons in turn; returns the messages.
+    ''' buttons in turn; returns the messages. The page goes to the stand-in opener.
     ''' </summary>
     Friend Function Download(choice As String, ParamArray buttons As String()) As List(Of String)
+        Dim opener = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/bin"))
+        Environment.SetEnvironmentVariable("PATH", opener & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("OPENED_PAGES", Pages)
         Dim options = OpenOptions()
         options.ComboBox1.Text = choice
         Dim shown As New List(Of String)
-        Answering(Sub()
-                      Try
-                          options.Button2.PerformClick()
-                      Catch ex As ComponentModel.Win32Exception
-                          ' Mono 6.8 cannot hand the download page to a browser.
-                      End Try
-                  End Sub,
+        Answering(Sub() options.Button2.PerformClick(),
                   buttons.Select(Function(button) New Action(Of Form)(Sub(box)
                                                                           shown.Add(Message(box))
                                                                           Press(box, button)
                                                                       End Sub)).ToArray())
         Return shown
+    End Function
+
+    ''' <summary>The pages the opener was handed, waiting a second for it, as it runs on its own.</summary>
+    Friend Function Opened() As String()
+        Dim deadline = Date.Now.AddSeconds(1)
+        Do While IO.File.ReadAllText(Pages) = "" AndAlso Date.Now < deadline
+            Thread.Sleep(50)
+        Loop
+        Return IO.File.ReadAllLines(Pages)
     End Function
 
     Protected Sub Run(body As Action)

@@ -219,6 +219,12 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub DownloadHandsTheChosenPageToTheOpener()
+        Run(Sub() Assert.Contains("download there Nederlands version", Download("Dutch(Nederlands)", "OK").Single()))
+        Assert.Equal({"http://nl.downloads.example/downloads.html"}, Opened())
+    End Sub
+
+    <Fact>
     Public Sub OkStoresLanguageAndUpdateChoice()
         Run(Sub()
                 Dim options = OpenOptions()

@@ -28,17 +28,18 @@ Public Class OptionsTests
     <Fact>
     Public Sub DownloadOfTheLanguageInUseCanBeCancelled()
         Run(Sub() Assert.StartsWith("You are currently using the english version", Download("English(Defult)", "Cancel").Single()))
+        Assert.Empty(Opened())
     End Sub
 
     <Theory>
-    <InlineData("English(Defult)", "English")>
-    <InlineData("Armenian(Հայերեն)", "Armenian")>
-    <InlineData("Dutch(Nederlands)", "Nederlands")>
-    <InlineData("Russian(Русский)", "Russian")>
-    Public Sub DownloadNamesTheChosenLanguage(choice As String, language As String)
+    <InlineData("English(Defult)", "English", "http://downloads.example/downloads.html")>
+    <InlineData("Armenian(Հայերեն)", "Armenian", "http://am.downloads.example/1350138114081378138114041398140014101396139813811408.html")>
+    <InlineData("Russian(Русский)", "Russian", "http://ru.downloads.example/10471072107510881091107910821080.html")>
+    Public Sub DownloadNamesTheChosenLanguageAndOpensItsPage(choice As String, language As String, page As String)
         ' The language in use is asked about first.
         Dim buttons = If(choice = "English(Defult)", {"OK", "OK"}, {"OK"})
         Run(Sub() Assert.Contains("download there " & language & " version", Download(choice, buttons).Last()))
+        Assert.Equal({page}, Opened())
     End Sub
 
     <Fact>
