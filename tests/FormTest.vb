@@ -29,6 +29,12 @@ Public MustInherit Class FormTest
         Return Forms.Form2
     End Function
 
+    ''' <summary>Puts the stand-in opener in stubs/bin first on PATH, once for all tests.</summary>
+    Shared Sub New()
+        Dim opener = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/bin"))
+        Environment.SetEnvironmentVariable("PATH", opener & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
     ''' <summary>The file that the stand-in opener in stubs/bin writes the pages it is handed to.</summary>
     Private ReadOnly Pages As String = IO.Path.GetTempFileName()
 
@@ -37,8 +43,6 @@ Public MustInherit Class FormTest
     ''' buttons in turn; returns the messages. The page goes to the stand-in opener.
     ''' </summary>
     Friend Function Download(choice As String, ParamArray buttons As String()) As List(Of String)
-        Dim opener = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/bin"))
-        Environment.SetEnvironmentVariable("PATH", opener & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("OPENED_PAGES", Pages)
         Dim options = OpenOptions()
         options.ComboBox1.Text = choice
