@@ -17,13 +17,15 @@ Public Class FSbuckup
         dialog.Filter = "Host File Buckup (*.hfb)|*.hfb|All Files (*.)|*.*"
         dialog.CheckPathExists = True
         dialog.Title = "Save File"
-        dialog.ShowDialog(Me)
+        If dialog.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
             sw = File.CreateText(dialog.FileName)
             sw.Write(Form1.RichTextBox1.Text)
             sw.Flush()
             sw.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
 
         Form1.ToolStripButton2.Enabled = False

@@ -56,14 +56,27 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    <Fact>
-    Public Sub BackupNowReplacesTheChosenFileWithTheHostsFile()
+    ''' <summary>A Windows folder of its own with a hosts file, which windir then names.</summary>
+    Private Shared Function WindowsFolder() As String
         Dim windows = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(IO.Path.Combine(windows, "system32", "drivers", "etc"))
         IO.File.WriteAllText(IO.Path.Combine(windows, "system32", "drivers", "etc", "hosts"), "127.0.0.1 test.example")
-        Dim backup = IO.Path.Combine(windows, "hosts.hfb")
-        IO.File.WriteAllText(backup, "an older backup")
         Environment.SetEnvironmentVariable("windir", windows)
+        Return windows
+    End Function
+
+    ''' <summary>A done backup turns the save buttons off, closes the notice and is stored.</summary>
+    Private Sub BackupDone(notice As Form, done As Boolean)
+        Assert.Equal(Not done, Forms.Form1.ToolStripButton2.Enabled)
+        Assert.Equal(Not done, Forms.Form1.SaveToolStripMenuItem.Enabled)
+        Assert.Equal(done, notice.IsDisposed)
+        Assert.Equal(done, Stored().FSbuckup)
+    End Sub
+
+    <Fact>
+    Public Sub BackupNowReplacesTheChosenFileWithTheHostsFile()
+        Dim backup = IO.Path.Combine(WindowsFolder(), "hosts.hfb")
+        IO.File.WriteAllText(backup, "an older backup")
         Run(Sub()
                 Forms.Form1.Show()
                 Dim notice = Forms.FSbuckup
@@ -75,10 +88,18 @@ Public Class JobTests
                           Sub(replace) Press(replace, "OK"))
                 Assert.Equal("127.0.0.1 test.example", Forms.Form1.RichTextBox1.Text)
                 Assert.Equal("127.0.0.1 test.example", IO.File.ReadAllText(backup))
-                Assert.False(Forms.Form1.ToolStripButton2.Enabled)
-                Assert.False(Forms.Form1.SaveToolStripMenuItem.Enabled)
-                Assert.True(notice.IsDisposed)
-                Assert.True(Stored().FSbuckup)
+                BackupDone(notice, True)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BackupCancelledMarksNothingDoneAndKeepsTheNotice()
+        WindowsFolder()
+        Run(Sub()
+                Forms.Form1.Show()
+                Dim notice = Forms.FSbuckup
+                Answering(Sub() notice.Button1.PerformClick(), Sub(save) Press(save, "Cancel"))
+                BackupDone(notice, False)
             End Sub)
     End Sub
 
