@@ -264,6 +264,8 @@ Public Class Form2
             AddRemoveHostline.ToolStripMenuItem2.Font = dlg.Font
             AddRemoveHostline.PasteCtrlVToolStripMenuItem.Font = dlg.Font
             AddRemoveHostline.ToolStripMenuItem3.Font = dlg.Font
+            AddRemoveHostline.CutCtrlXToolStripMenuItem.Font = dlg.Font
+            AddRemoveHostline.ToolStripMenuItem4.Font = dlg.Font
             Form1.ShowToolStripMenuItem.Font = dlg.Font
             Form1.ShowToolbarToolStripMenuItem.Font = dlg.Font
             Form1.ShowMenuBarToolStripMenuItem.Font = dlg.Font
@@ -386,7 +388,7 @@ Public Class Form2
         eColordig1.color = Form1.RichTextBox1.ForeColor
         If eColordig1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            AboutBox1.ForeColor = (eColordig1.color)
+            AboutBox1.TextBoxDescription.ForeColor = (eColordig1.color)
             Form1.ToolStripTextBox1.ForeColor = (eColordig1.color)
             Form1.ToolStripTextBox2.ForeColor = (eColordig1.color)
             Form1.RichTextBox1.ForeColor = (eColordig1.color)
@@ -404,7 +406,7 @@ Public Class Form2
         dlg.Font = Form1.RichTextBox1.Font
         If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            AboutBox1.Font = (dlg.Font)
+            AboutBox1.TextBoxDescription.Font = (dlg.Font)
             Form1.ToolStripTextBox1.Font = (dlg.Font)
             Form1.ToolStripTextBox2.Font = (dlg.Font)
             Form1.RichTextBox1.Font = (dlg.Font)
