@@ -1,7 +1,7 @@
 Imports ElmeNix._1._0.My
 
-''' <summary>One test for each job, through the forms as the main window joins them.</summary>
-Public Class JobTests
+''' <summary>What the program does, each tried through the forms as the main window joins them.</summary>
+Public Class ProgramTests
     Inherits FormTest
 
     Private Shared ReadOnly Serif As New Font("DejaVu Serif", 12)
